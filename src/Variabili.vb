@@ -1,0 +1,29 @@
+Module Variabili
+
+    Public Ora_Segnale As DateTime = Now
+
+    ' ******************************************************* Percorsi comuni
+    Public Percorso_SFW As String
+
+    Public Percorso_IMG As String
+
+    Public Function Percorso_Software() As String
+
+        Dim sStartupPath As String
+        sStartupPath = Application.StartupPath
+        ' Mid returns the last character, so a backslash is added only when missing and callers
+        ' can append names directly.
+        If Mid(sStartupPath, sStartupPath.Length) <> "\" Then sStartupPath += "\"
+        Return sStartupPath
+
+    End Function
+
+    Public Function Percorso_Immagini() As String
+        ' Definizione della diectory dove visualizzare le immagini del software
+        Dim sPercorso_Software As String
+        sPercorso_Software = Percorso_Software()
+        ' Depends on that trailing backslash, and also ends with one.
+        sPercorso_Software += "Immagini\"
+        Return sPercorso_Software
+    End Function
+End Module
