@@ -11,9 +11,9 @@ Module Variabili
 
         Dim sStartupPath As String
         sStartupPath = Application.StartupPath
-        ' Mid returns the last character, so a backslash is added only when missing and callers
-        ' can append names directly.
-        If Mid(sStartupPath, sStartupPath.Length) <> "\" Then sStartupPath += "\"
+        ' Mid returns the last character, so the platform's separator is added only when missing and
+        ' callers can append names directly.
+        If Mid(sStartupPath, sStartupPath.Length) <> System.IO.Path.DirectorySeparatorChar Then sStartupPath += System.IO.Path.DirectorySeparatorChar
         Return sStartupPath
 
     End Function
@@ -22,8 +22,8 @@ Module Variabili
         ' Definizione della diectory dove visualizzare le immagini del software
         Dim sPercorso_Software As String
         sPercorso_Software = Percorso_Software()
-        ' Depends on that trailing backslash, and also ends with one.
-        sPercorso_Software += "Immagini\"
+        ' Depends on that trailing separator, and also ends with one.
+        sPercorso_Software += "Immagini" & System.IO.Path.DirectorySeparatorChar
         Return sPercorso_Software
     End Function
 End Module
