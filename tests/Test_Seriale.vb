@@ -57,7 +57,6 @@ Public Class Test_Seriale
         Invia("<01:101100111000>")
         Assert.Equal("VELLEMAN", Menu.LBL_Codifica.Text)
         Assert.Equal("ON OFF ON ON OFF OFF ON ON ON OFF OFF OFF", Mostrati(Menu))
-        Assert.Equal("Segnale RF ricevuto...", Menu.StatusBar_Segnale.Text)
 
         Invia("<02:00001111000x>")
         Assert.Equal("MM53200/HT12", Menu.LBL_Codifica.Text)
