@@ -85,7 +85,7 @@ Public Class FRM_Menu
 #Region "Comunicazione Seriale"
 
     ''' <summary>
-    ''' Must match the signature of Controlla_Dato_Seriale, which it wraps for Invoke.
+    ''' Must match the signature of Controlla_Dato_Seriale, which it wraps for BeginInvoke.
     ''' </summary>
     Private Delegate Sub CambiaTesto(ByVal dato As String)
 
@@ -96,12 +96,16 @@ Public Class FRM_Menu
         On Error GoTo L0
 
         ' ReadLine waits for SerialPort.NewLine and strips it. A timeout or a closed port jumps to
-        ' L0, and that line is lost.
-        Ser_Data = SerialPort1.ReadLine
+        ' L0, and that line is lost. One event may cover several lines, so every line already
+        ' received is read.
+        Do
+            Ser_Data = SerialPort1.ReadLine
 
-        ' DataReceived is raised on a secondary thread, so the controls are touched only through
-        ' Invoke on the UI thread.
-        If Me.InvokeRequired Then TXT_LOG.Invoke(New CambiaTesto(AddressOf Controlla_Dato_Seriale), Ser_Data)
+            ' DataReceived is raised on a secondary thread, so the controls are touched only on the
+            ' UI thread, through BeginInvoke: it does not wait, so a Close on the UI thread never
+            ' waits on this thread while this one waits on the UI.
+            If Me.InvokeRequired Then TXT_LOG.BeginInvoke(New CambiaTesto(AddressOf Controlla_Dato_Seriale), Ser_Data)
+        Loop While SerialPort1.BytesToRead > 0
 
 L0:
 
@@ -114,7 +118,7 @@ L0:
         On Error Resume Next
         Dim Cod As String
 
-        TXT_LOG.AppendText(dato & vbLf & vbCr)
+        TXT_LOG.AppendText(dato & vbCrLf)
 
         ' Frames are told apart by total length and a three-character prefix. Mid is 1-based and
         ' character 4 is skipped. A 15-character "<03" line yields 9 code characters from

@@ -68,6 +68,16 @@ Public Class Test_Seriale
         Invia("ciao")
         Assert.Equal("MM53200/HT12", Menu.LBL_Codifica.Text)
         Assert.Equal("OFF OFF OFF OFF ON ON ON ON OFF OFF OFF OFF", Mostrati(Menu))
+
+        ' Two frames while the window is busy, then "Disconnetti": the reading thread has read both
+        ' without waiting for the window, and both are still drawn in order.
+        Ricevitore.StandardInput.Write("<01:111111111111>" & vbLf & "<01:000000000001>" & vbLf)
+        Ricevitore.StandardInput.Flush()
+        Threading.Thread.Sleep(1000)
+        Assert.Equal(0, Menu.SerialPort1.BytesToRead)
+        Menu.BT_ApriCOM.PerformClick()
+        Assert.True(Attendi(Function() Menu.TXT_LOG.Text.Contains("<01:000000000001>")))
+        Assert.Equal("OFF OFF OFF OFF OFF OFF OFF OFF OFF OFF OFF ON", Mostrati(Menu))
     End Sub
 
     <Fact>
