@@ -170,8 +170,8 @@ L0:
             SerialPort1.PortName = CMB_COM.Text
             ' The string is converted implicitly to the numeric BaudRate.
             SerialPort1.BaudRate = CMB_Baud.Text
-            SerialPort1.DataBits = "8"
-            SerialPort1.StopBits = "1"
+            SerialPort1.DataBits = 8
+            SerialPort1.StopBits = System.IO.Ports.StopBits.One
             SerialPort1.Handshake = System.IO.Ports.Handshake.None
             SerialPort1.Parity = System.IO.Ports.Parity.None
 
