@@ -408,13 +408,9 @@ L0:
 
     Private Sub Timer_Segnale_Tick(sender As System.Object, e As System.EventArgs) Handles Timer_Segnale.Tick
 
-        Dim T1 As Long
-
         ' The timer ticks every 200 ms, so the text reverts roughly one second after the last
         ' accepted frame.
-        T1 = DateDiff(DateInterval.Second, Ora_Segnale, Now)
-
-        If T1 >= 1 Then StatusBar_Segnale.Text = "Nessun Segnale"
+        If DateDiff(DateInterval.Second, Ora_Segnale, Now) >= 1 Then StatusBar_Segnale.Text = "Nessun Segnale"
 
     End Sub
 

@@ -20,10 +20,7 @@ Module Variabili
 
     Public Function Percorso_Immagini() As String
         ' Definizione della diectory dove visualizzare le immagini del software
-        Dim sPercorso_Software As String
-        sPercorso_Software = Percorso_Software()
-        ' Depends on that trailing separator, and also ends with one.
-        sPercorso_Software += "Immagini" & System.IO.Path.DirectorySeparatorChar
-        Return sPercorso_Software
+        ' Depends on the trailing separator of Percorso_Software, and also ends with one.
+        Return Percorso_Software() & "Immagini" & System.IO.Path.DirectorySeparatorChar
     End Function
 End Module
